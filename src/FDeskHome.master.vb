@@ -1,0 +1,4 @@
+Partial Class FrontDesk_FDeskHome
+    Inherits System.Web.UI.MasterPage
+
+End Class
